@@ -3,6 +3,10 @@ Public Class LoginWindow
         Me.Close()
     End Sub
 
+    Private Sub MinimizeButton_Click(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs) Handles MinimizeButton.Click
+        Me.WindowState = Windows.WindowState.Minimized
+    End Sub
+
     Private Sub LoginWindow_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Input.MouseButtonEventArgs) Handles MyBase.MouseDown
         If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
             Me.DragMove()
