@@ -15,7 +15,9 @@ Partial Public Class PaymentReceiptWindow
     End Sub
 
     Private Sub PaymentReceiptWindow_MouseDown(ByVal sender As Object, ByVal e As Input.MouseButtonEventArgs) Handles Me.MouseDown
-        Me.DragMove()
+        If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
+            Me.DragMove()
+        End If
     End Sub
 
     ''' <summary>

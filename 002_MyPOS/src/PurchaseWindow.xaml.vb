@@ -31,7 +31,7 @@ Public Class PurchaseWindow
         Me.WindowState = Windows.WindowState.Minimized
     End Sub
 
-    Private Sub CancelButton_Click(sender As Object, e As System.Windows.RoutedEventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(sender As Object, e As System.Windows.RoutedEventArgs) Handles CancelButton.Click, OKButton.Click
         RemarksStackPanel.Visibility = Windows.Visibility.Visible
         TaxDiscountDataGrid.Visibility = Windows.Visibility.Collapsed
         TaxDiscountStackPanel.Visibility = Windows.Visibility.Collapsed
@@ -47,6 +47,8 @@ Public Class PurchaseWindow
 
     Private Sub PurchaseWindow_MouseDown(sender As Object, e As System.Windows.Input.MouseButtonEventArgs) Handles MyBase.MouseDown
         ' With WindowStyle None there is no title bar, so this is how the window is moved.
-        Me.DragMove()
+        If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
+            Me.DragMove()
+        End If
     End Sub
 End Class

@@ -19,14 +19,14 @@ Public Class SalesBillWindow
         Me.WindowState = Windows.WindowState.Minimized
     End Sub
 
-    Private Sub CancelButton_Click(sender As Object, e As System.Windows.RoutedEventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(sender As Object, e As System.Windows.RoutedEventArgs) Handles CancelButton.Click, OKButton.Click
         RemarksStackPanel.Visibility = Windows.Visibility.Visible
         TaxDiscountDataGrid.Visibility = Windows.Visibility.Collapsed
         TaxDiscountStackPanel.Visibility = Windows.Visibility.Collapsed
     End Sub
 
     Private Sub OtherChargesTextBlock_MouseLeftButtonDown(sender As Object, e As System.Windows.Input.MouseButtonEventArgs) Handles OtherChargesTextBlock.MouseLeftButtonDown
-        ' Remarks shares this grid cell with the tax grid. Cancel shows it again.
+        ' Remarks shares this grid cell with the tax grid. OK or Cancel shows it again.
         RemarksStackPanel.Visibility = Windows.Visibility.Collapsed
         TaxDiscountDataGrid.Visibility = Windows.Visibility.Visible
         TaxDiscountStackPanel.Visibility = Windows.Visibility.Visible
@@ -34,6 +34,8 @@ Public Class SalesBillWindow
 
     Private Sub SalesBillWindow_MouseDown(sender As Object, e As System.Windows.Input.MouseButtonEventArgs) Handles Me.MouseDown
         ' There is no title bar with WindowStyle None, so dragging anywhere moves the window.
-        Me.DragMove()
+        If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
+            Me.DragMove()
+        End If
     End Sub
 End Class

@@ -41,11 +41,17 @@ Partial Public Class SearchWindow
     End Sub
 
     Private Sub MainWindow_MouseDown(ByVal sender As Object, ByVal e As Input.MouseButtonEventArgs) Handles Me.MouseDown
-        Me.DragMove()
+        If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
+            Me.DragMove()
+        End If
     End Sub
 
 
     Private Sub CloseButton_Click(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles CloseButton.Click
         Me.Close()
+    End Sub
+
+    Private Sub MinimizeButton_Click(sender As System.Object, e As System.Windows.RoutedEventArgs) Handles MinimizeButton.Click
+        Me.WindowState = Windows.WindowState.Minimized
     End Sub
 End Class
