@@ -12,7 +12,7 @@ Partial Public Class SearchWindow
     ''' Marks the routed command as handled, so it stops routing further up the element tree.
     ''' </summary>
     Private Sub CommandBinding_Executed(ByVal sender As Object, ByVal e As ExecutedRoutedEventArgs)
-        MessageBox.Show([String].Format("Command: {0}" & vbCrLf & "Parameter: {1}" & vbCrLf & "Source: {2}" & vbCrLf & "Original Source: {3}", e.Command, e.Parameter, e.Source, e.OriginalSource), e.RoutedEvent.Name)
+        MessageBox.Show(String.Format("Command: {0}" & vbCrLf & "Parameter: {1}" & vbCrLf & "Source: {2}" & vbCrLf & "Original Source: {3}", e.Command, e.Parameter, e.Source, e.OriginalSource), e.RoutedEvent.Name)
         e.Handled = True
     End Sub
 
@@ -40,7 +40,7 @@ Partial Public Class SearchWindow
 
     End Sub
 
-    Private Sub MainWindow_MouseDown(ByVal sender As Object, ByVal e As Input.MouseButtonEventArgs) Handles Me.MouseDown
+    Private Sub SearchWindow_MouseDown(ByVal sender As Object, ByVal e As Input.MouseButtonEventArgs) Handles Me.MouseDown
         If e.ChangedButton = System.Windows.Input.MouseButton.Left Then
             Me.DragMove()
         End If
