@@ -1,5 +1,5 @@
 Public Class ChartWindow
-    Private Sub showColumnChart()
+    Private Sub ShowCharts()
         Dim myChartData As New List(Of KeyValuePair(Of String, Integer))
         myChartData.Add(New KeyValuePair(Of String, Integer)("Developer", 60))
         myChartData.Add(New KeyValuePair(Of String, Integer)("Misc", 20))
@@ -17,6 +17,6 @@ Public Class ChartWindow
     End Sub
 
     Private Sub ChartWindow_Loaded(ByVal sender As System.Object, ByVal e As System.Windows.RoutedEventArgs) Handles Me.Loaded
-        showColumnChart()
+        ShowCharts()
     End Sub
 End Class
